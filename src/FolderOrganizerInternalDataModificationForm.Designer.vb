@@ -291,6 +291,7 @@ Partial Class FolderOrganizerInternalDataModificationForm
         '
         Me.ProcessCustomOrderNumericUpDown.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ProcessCustomOrderNumericUpDown.Location = New System.Drawing.Point(188, 421)
+        Me.ProcessCustomOrderNumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
         Me.ProcessCustomOrderNumericUpDown.Name = "ProcessCustomOrderNumericUpDown"
         Me.ProcessCustomOrderNumericUpDown.Size = New System.Drawing.Size(120, 26)
         Me.ProcessCustomOrderNumericUpDown.TabIndex = 17
@@ -302,6 +303,8 @@ Partial Class FolderOrganizerInternalDataModificationForm
         Me.ProcessRunCounterNumericUpDown.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ProcessRunCounterNumericUpDown.Increment = New Decimal(New Integer() {1, 0, 0, 327680})
         Me.ProcessRunCounterNumericUpDown.Location = New System.Drawing.Point(188, 389)
+        Me.ProcessRunCounterNumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
+        Me.ProcessRunCounterNumericUpDown.Minimum = New Decimal(New Integer() {2147483647, 0, 0, -2147483648})
         Me.ProcessRunCounterNumericUpDown.Name = "ProcessRunCounterNumericUpDown"
         Me.ProcessRunCounterNumericUpDown.Size = New System.Drawing.Size(120, 26)
         Me.ProcessRunCounterNumericUpDown.TabIndex = 16
@@ -311,6 +314,7 @@ Partial Class FolderOrganizerInternalDataModificationForm
         '
         Me.ProcessIDNumericUpDown.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ProcessIDNumericUpDown.Location = New System.Drawing.Point(188, 286)
+        Me.ProcessIDNumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
         Me.ProcessIDNumericUpDown.Name = "ProcessIDNumericUpDown"
         Me.ProcessIDNumericUpDown.Size = New System.Drawing.Size(120, 26)
         Me.ProcessIDNumericUpDown.TabIndex = 15

@@ -14,7 +14,7 @@ Public Class FolderOrganizerInternalDataModificationForm
     End Enum
 
     'Data From Data File
-    Dim NewProcessList As List(Of ProcessClass)
+    Dim NewProcessList As New List(Of ProcessClass)
     Dim ErrorCodeString As String
     Dim ErrorString As String
     Dim AdditionalInformationString As String
@@ -227,8 +227,8 @@ Public Class FolderOrganizerInternalDataModificationForm
             Index = ProcessListView.SelectedIndices(0)
             'SetData
             ProcessIndex = Index
-            ' NumericUpDown throws when a value lies outside Minimum..Maximum. The designer leaves
-            ' these at 0..100, so a larger ID or counter stops the remaining fields from loading.
+            ' NumericUpDown throws when a value lies outside Minimum..Maximum, which the designer
+            ' sets wide enough for any ID, counter or order the program makes.
             ProcessIDNumericUpDown.Value = NewProcessList(Index).ID
             ProcessNameTextBox.Text = NewProcessList(Index).Name
             ProcessPathTextBox.Text = NewProcessList(Index).Path
@@ -309,6 +309,18 @@ Public Class FolderOrganizerInternalDataModificationForm
             ' Unchecked gives False.
             IntroMessage = ShowIntroCheckBox.CheckState
             RefreshSettingsData(CurrentDataType)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Takes the same fields as Try Changes, and also the size and location that Try only previews.
+    ''' </summary>
+    Private Sub SaveSettingsDataButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            FormSize = New Size(CInt(SizeXTextBox.Text), CInt(SizeYTextBox.Text))
+            FormLocation = New Point(CInt(LocationXTextBox.Text), CInt(LocationYTextBox.Text))
+            TryChangeSettingsDataButton_Click(sender, e)
         Catch ex As Exception
 
         End Try
@@ -524,7 +536,7 @@ Public Class FolderOrganizerInternalDataModificationForm
                 'Save File
                 FileCreator.Close()
                 'Inform User Of Success
-                Dim DialoForm As New DialogForm("Data File written to:" & vbNewLine & Application.StartupPath & FilePath, "Folder Organizer - Write Data File", DialogForm.DialogType.OkInformation, True)
+                Dim DialoForm As New DialogForm("Data File written to:" & vbNewLine & IO.Path.Combine(Application.StartupPath, FilePath), "Folder Organizer - Write Data File", DialogForm.DialogType.OkInformation, True)
                 DialoForm.ShowDialog()
             End If
         Catch ex As Exception

@@ -290,6 +290,7 @@ Module FolderOrganizerModule
                 Case ProcessModification.Edit
                     Model.ModifyProcess(NewName, NewPath, RunCounterIncrease, NewCustomOrder, False)
                 Case ProcessModification.Restore
+                    CheckDeletedList(Process.Path)
             End Select
 
         Catch ex As Exception
@@ -307,7 +308,9 @@ Module FolderOrganizerModule
             For Each row In Model.DeletedList
                 If row.Path = Path Then
                     If row.Deleted = True Then
+                        ' RestoreProcess restores every match and changes the list, so the loop ends.
                         Model.RestoreProcess(Path)
+                        Exit For
                     End If
                 End If
             Next
@@ -496,10 +499,77 @@ Module FolderOrganizerModule
                 writer.WriteLine(Row)
             Next
             writer.Close()
-            Dim MyDialog As New DialogForm("Data File written to:" + vbCrLf + Application.StartupPath + TextFileName, "Folder Organizer - Write Data File", DialogForm.DialogType.OkInformation, True)
+            Dim MyDialog As New DialogForm("Data File written to:" + vbCrLf + Path.Combine(Application.StartupPath, TextFileName), "Folder Organizer - Write Data File", DialogForm.DialogType.OkInformation, True)
             MyDialog.ShowDialog()
         Catch ex As Exception
             DisplayError(InternalError.WriteData)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads a data file in the layout that WriteAllDataToFile writes, and fills the list and values
+    ''' given. Nothing is changed when the file cannot be read or converted.
+    ''' </summary>
+    ''' <param name="FileName">String</param>
+    ''' <param name="Failed">Set to True when the file cannot be read</param>
+    ''' <param name="ProcessList">The list the file's processes are added to</param>
+    ''' <remarks></remarks>
+    Sub ReadInDataFile(ByVal FileName As String, ByRef Failed As Boolean, ByVal ProcessList As List(Of ProcessClass), ByRef ErrorCode As String, ByRef AdditionalInformation As String, ByRef Description As String, ByRef ErrorString As String, ByRef Comments As String, ByRef MainFormRunCounter As Integer, ByRef RunCounterDouble As Decimal, ByRef CustomOrderInteger As Integer, ByRef IDInteger As Integer, ByRef Size As Size, ByRef Location As Point, ByRef Resolution As Size, ByRef View As String, ByRef Version As String)
+        Try
+            Dim Lines() As String = File.ReadAllLines(FileName)
+            Dim Index As Integer = 0
+            ' Six lines a process until the first "[BREAK]" line.
+            Dim NewProcessList As New List(Of ProcessClass)
+            Do While Lines(Index) <> "[BREAK]"
+                Dim NewProcess As New ProcessClass
+                NewProcess.ID = CInt(Lines(Index))
+                NewProcess.Name = Lines(Index + 1)
+                NewProcess.Path = Lines(Index + 2)
+                NewProcess.RunCounter = CDec(Lines(Index + 3))
+                NewProcess.CustomOrder = CInt(Lines(Index + 4))
+                NewProcess.Deleted = CBool(Lines(Index + 5))
+                NewProcessList.Add(NewProcess)
+                Index += 6
+            Loop
+            ' Each later value ends at its own "[BREAK]" line; a description or comment may take
+            ' several lines.
+            Dim Values As New List(Of String)
+            Dim ValueLines As New List(Of String)
+            For Index = Index + 1 To Lines.Length - 1
+                If Lines(Index) = "[BREAK]" Then
+                    Values.Add(String.Join(vbCrLf, ValueLines))
+                    ValueLines.Clear()
+                Else
+                    ValueLines.Add(Lines(Index))
+                End If
+            Next
+            ' Every value is converted before any is handed back.
+            Dim NewRunCounterDouble As Decimal = CDec(Values(5))
+            Dim NewCustomOrderInteger As Integer = CInt(Values(6))
+            Dim NewIDInteger As Integer = CInt(Values(7))
+            Dim NewMainFormRunCounter As Integer = CInt(Values(8))
+            Dim NewSize As New Size(CInt(Values(9)), CInt(Values(10)))
+            Dim NewLocation As New Point(CInt(Values(11)), CInt(Values(12)))
+            Dim NewResolution As New Size(CInt(Values(13)), CInt(Values(14)))
+            Dim NewVersion As String = Values(16)
+            ErrorCode = Values(0)
+            AdditionalInformation = Values(1)
+            Description = Values(2)
+            ErrorString = Values(3)
+            Comments = Values(4)
+            RunCounterDouble = NewRunCounterDouble
+            CustomOrderInteger = NewCustomOrderInteger
+            IDInteger = NewIDInteger
+            MainFormRunCounter = NewMainFormRunCounter
+            Size = NewSize
+            Location = NewLocation
+            Resolution = NewResolution
+            View = Values(15)
+            Version = NewVersion
+            ProcessList.AddRange(NewProcessList)
+        Catch ex As Exception
+            Failed = True
+            DisplayError(InternalError.ReadInDataFile)
         End Try
     End Sub
 

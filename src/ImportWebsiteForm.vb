@@ -24,9 +24,11 @@ Public Class ImportWebsiteForm
                     Exit Sub
                 Else
                     Try
-                        ' If RestoreProcess does not throw, the handler returns without adding an
-                        ' entry; a failure moves on to the next entry.
+                        ' If RestoreProcess does not throw, the deleted entry is back and nothing is
+                        ' added; a failure moves on to the next entry.
                         Model.RestoreProcess(Filter)
+                        RefreshListView()
+                        Me.Close()
                         Exit Sub
                     Catch ex As Exception
                     End Try

@@ -179,15 +179,14 @@ Public Class ModelClass
 
             My.Settings.ProcessString = String.Empty 'Empty the previously save string so there is no crossover of data
 
-            ' After this loop ProcessList also holds the deleted entries, still with Deleted set
-            ' to True, and they stay in it once the sub ends.
-            For Each process As ProcessClass In DeletedList 'Add deleted processes so they can be saved too but with the deleted set to True
-                ProcessList.Add(process)
-            Next
+            ' The deleted entries are saved too, with Deleted set to True, from a copy so that
+            ' ProcessList itself is left as it is.
+            Dim AllProcesses As New List(Of ProcessClass)(ProcessList)
+            AllProcesses.AddRange(DeletedList)
 
             ' Each process writes six fields, each followed by [BREAK], so a name or path that
             ' contains [BREAK] shifts every later field.
-            For Each Process As ProcessClass In ProcessList 'For every process in the processlist
+            For Each Process As ProcessClass In AllProcesses 'For every process in the processlist
                 My.Settings.ProcessString += Process.Name 'Add process name to ProcessString
                 My.Settings.ProcessString += "[BREAK]" 'Break to mark end of process name
 
@@ -220,9 +219,9 @@ Public Class ModelClass
         ' If a field fails to convert, the exception is swallowed. Processes read before it stay
         ' in ProcessList and the deleted ones are not moved out.
         Try
-            ' Only ProcessList is cleared; deleted entries are appended to whatever DeletedList
-            ' already holds.
+            ' Both lists are cleared, so a second load does not double any entry.
             ProcessList.Clear() 'Clear ProcessList to prepare it for adding processes that were saved
+            DeletedList.Clear()
 
             Dim TempString As String = My.Settings.ProcessString 'Declare TempString and assign it to the setting processstring 
             ' The string ends with [BREAK], so the split gives 6 fields per process plus one

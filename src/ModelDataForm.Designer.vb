@@ -94,6 +94,7 @@ Partial Class ModelDataForm
         'UIDNumericUpDown
         '
         Me.UIDNumericUpDown.Location = New System.Drawing.Point(12, 283)
+        Me.UIDNumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
         Me.UIDNumericUpDown.Name = "UIDNumericUpDown"
         Me.UIDNumericUpDown.Size = New System.Drawing.Size(120, 20)
         Me.UIDNumericUpDown.TabIndex = 4
@@ -101,6 +102,7 @@ Partial Class ModelDataForm
         'CONumericUpDown
         '
         Me.CONumericUpDown.Location = New System.Drawing.Point(553, 283)
+        Me.CONumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
         Me.CONumericUpDown.Name = "CONumericUpDown"
         Me.CONumericUpDown.Size = New System.Drawing.Size(120, 20)
         Me.CONumericUpDown.TabIndex = 5
@@ -110,6 +112,8 @@ Partial Class ModelDataForm
         Me.RCNumericUpDown.DecimalPlaces = 5
         Me.RCNumericUpDown.Increment = New Decimal(New Integer() {1, 0, 0, 327680})
         Me.RCNumericUpDown.Location = New System.Drawing.Point(427, 283)
+        Me.RCNumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
+        Me.RCNumericUpDown.Minimum = New Decimal(New Integer() {2147483647, 0, 0, -2147483648})
         Me.RCNumericUpDown.Name = "RCNumericUpDown"
         Me.RCNumericUpDown.Size = New System.Drawing.Size(120, 20)
         Me.RCNumericUpDown.TabIndex = 6

@@ -8,6 +8,7 @@ Public Class ModelDataForm
     Public Sub Reload()
         'Clears the process list
         Me.ProcessListView.Items.Clear()
+        NewProcessList.Clear()
 
         For x As Integer = 0 To Model.NumberOfProcesses - 1
             NewProcessList.Add(Model.GetProcessAtIndex(x))
@@ -34,8 +35,8 @@ Public Class ModelDataForm
     End Sub
 
     Private Sub ProcessListView_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProcessListView.SelectedIndexChanged
-        ' With no selection SelectedIndices(0) throws, and a value outside a NumericUpDown's
-        ' Minimum to Maximum range throws too; both are swallowed, leaving the boxes unchanged.
+        ' With no selection SelectedIndices(0) throws, which is swallowed, leaving the boxes
+        ' unchanged.
         Try
             'Gets the index of the selected item
             Dim index As Integer = Me.ProcessListView.SelectedIndices(0)

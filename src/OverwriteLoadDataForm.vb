@@ -56,8 +56,8 @@ Public Class OverwriteLoadDataForm
             ' Settings are saved at once, while the entries are only kept once the program exits,
             ' as the message below states.
             My.Settings.Save()
-            MAINForm.Size = Size
-            MAINForm.Location = Location
+            MAINForm.Size = tempMainFormSize
+            MAINForm.Location = tempMainFormLocation
 
             ' Continue and Cancel are hidden and the control box is off, so the exit button is the
             ' only way on.
@@ -94,12 +94,12 @@ Public Class OverwriteLoadDataForm
                 Dim CurrentLetterscharSting As String
                 Dim TempLettersList As New List(Of String)
                 Dim index As Integer = 0
-                For Each CurrentLetterChar As Char In tempCurrentFileStream.ReadToEnd()
-                    'Take the current letter and copy it to the temp letter string.
-                    CurrentLetterscharSting = CurrentLetterChar
+                Do While tempCurrentFileStream.Peek() >= 0
+                    'Take the current line and copy it to the temp letter string.
+                    CurrentLetterscharSting = tempCurrentFileStream.ReadLine()
                     'Add the temp letter string to the temp letters list
                     TempLettersList.Add(CurrentLetterscharSting)
-                Next
+                Loop
 
                 'Read in the file by process.
                 'process property locations:
@@ -209,6 +209,8 @@ Public Class OverwriteLoadDataForm
     Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         ' isExit is set before MAINForm.Close so it is already set while the main form closes.
         isExit = True
+        ' The main form is enabled first: Mono ignores Close on a disabled form.
+        MAINForm.Enabled = True
         MAINForm.Close()
         Me.Close()
     End Sub

@@ -1,0 +1,68 @@
+Imports System.Linq
+Imports Folder_Organizer.My
+
+''' <summary>
+''' The start and the small forms around it.
+''' </summary>
+Public Class StartTests
+
+    <Theory>
+    <InlineData(True, GetType(IntroMessageForm))>
+    <InlineData(False, GetType(MAINForm))>
+    Sub StartupFormShowsIntroOrMainWindowAfterItsTimer(ByVal ShowIntro As Boolean, ByVal Shown As Type)
+        Reset()
+        Settings.ShowIntroMessage = ShowIntro
+        Dim Startup As StartupForm = MyProject.Forms.StartupForm
+        Startup.Show()
+        WaitFor(Function() Startup.IsDisposed)
+        Assert.True(Startup.IsDisposed)
+        Assert.Equal({Shown}, Windows.Forms.Application.OpenForms.Cast(Of Form).Where(Function(Open) Open.Visible).Select(Function(Open) Open.GetType()))
+    End Sub
+
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Sub IntroContinueKeepsTheChoiceAndOpensMainWindow(ByVal DoNotShowAgain As Boolean)
+        Reset()
+        Dim Intro As IntroMessageForm = MyProject.Forms.IntroMessageForm
+        Intro.Show()
+        Intro.DoNotShowCheckBox.Checked = DoNotShowAgain
+        Intro.ContinueButton.PerformClick()
+        Settings.Reload()
+        Assert.Equal(Not DoNotShowAgain, Settings.ShowIntroMessage)
+        Assert.True(Intro.IsDisposed)
+        Assert.True(MyProject.Forms.MAINForm.Visible)
+    End Sub
+
+    <Fact>
+    Sub ExitFormCancelKeepsMainWindowAndExitSavesAndClosesIt()
+        Reset()
+        Dim Main As MAINForm = MainWith("/data/kept.sh")
+        Main.ExitToolStripMenuItem.PerformClick()
+        MyProject.Forms.ExitForm.CancelExitButton.PerformClick()
+        Assert.False(isExit)
+        Assert.True(Main.Visible)
+
+        ' Closing the main window itself asks through ExitForm too.
+        Main.Close()
+        Assert.True(Main.Visible)
+        MyProject.Forms.ExitForm.ExitButton.PerformClick()
+        Assert.True(isExit)
+        Assert.True(Main.IsDisposed)
+        Assert.False(MyProject.Forms.ExitForm.Visible)
+        Assert.Contains("/data/kept.sh", Settings.ProcessString)
+    End Sub
+
+    <Fact>
+    Sub AutoCloseNoticeClosesItselfWhileErrorDialogWaits()
+        Reset()
+        Dim Notice As New DialogForm("Data File written to:", "Notice", DialogForm.DialogType.OkInformation, True)
+        Dim ErrorDialog As New DialogForm("Invalid URL.", "Error", DialogForm.DialogType.OkError, False)
+        Notice.Show()
+        ErrorDialog.Show()
+        WaitFor(Function() Notice.IsDisposed, 10)
+        Assert.True(Notice.IsDisposed)
+        Assert.True(ErrorDialog.Visible)
+    End Sub
+
+End Class
