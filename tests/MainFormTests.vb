@@ -17,7 +17,7 @@ Public Class MainFormTests
         Dim Main As MAINForm = MainWith(Script, Missing)
 
         Main.ProcessListView.Items(0).Selected = True
-        Raise(Main, "OpenProcess")
+        Raise(Main, "ProcessListView_KeyDown", New KeyEventArgs(Keys.Enter))
         WaitFor(Function() IO.File.Exists(Marker))
         Assert.True(IO.File.Exists(Marker))
         Assert.Equal(1.9D, Model.GetProcessAtIndex(0).RunCounter)

@@ -56,10 +56,10 @@ Public Class StartTests
     <Fact>
     Sub AutoCloseNoticeClosesItselfWhileErrorDialogWaits()
         Reset()
-        Dim Notice As New DialogForm("Data File written to:", "Notice", DialogForm.DialogType.OkInformation, True)
         Dim ErrorDialog As New DialogForm("Invalid URL.", "Error", DialogForm.DialogType.OkError, False)
-        Notice.Show()
+        Dim Notice As New DialogForm("Data File written to:", "Notice", DialogForm.DialogType.OkInformation, True)
         ErrorDialog.Show()
+        Notice.Show()
         WaitFor(Function() Notice.IsDisposed, 10)
         Assert.True(Notice.IsDisposed)
         Assert.True(ErrorDialog.Visible)

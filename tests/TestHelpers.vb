@@ -15,6 +15,8 @@ Module TestHelpers
     ''' folder holding the "C:" folder that ImportForm reads.
     ''' </summary>
     Sub Reset()
+        Watcher.Start()
+        Answered.Clear()
         isExit = True
         For Each Open In Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
             Open.Close()
@@ -89,32 +91,41 @@ Module TestHelpers
         CType(Dialog.AcceptButton, Button).PerformClick()
     End Sub
 
+    Private Answer As Action(Of Form)
+    Private Messages As New List(Of String)
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private WithEvents Watcher As New Timer With {.Interval = 100}
+
     ''' <summary>
-    ''' Runs Action while a timer answers the topmost modal form: message dialogs and the error
-    ''' form are closed, any other form goes to Answer (or is closed without one). Returns the
-    ''' message of each dialog met.
+    ''' Answers the topmost modal form in every test, so that no dialog can hold a test up: message
+    ''' dialogs and the error form are closed, any other form goes once to the reply that Answering
+    ''' gives and is closed if it is still open after that. The reply runs after the tick, so that
+    ''' the timer also ticks in a dialog it opens.
     ''' </summary>
-    Function Answering(ByVal Action As Action, Optional ByVal Answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim Messages As New List(Of String)
-        Dim Answered As New HashSet(Of Form)
-        Dim Watcher As New Timer With {.Interval = 100}
-        ' The answer runs after the tick, so that the timer also ticks in a dialog it opens.
-        AddHandler Watcher.Tick,
-            Sub()
-                Dim Top As Form = Windows.Forms.Application.OpenForms.Cast(Of Form).LastOrDefault(Function(Open) Open.Modal AndAlso Open.Visible)
-                If Top Is Nothing OrElse Not Answered.Add(Top) Then Return
-                If TypeOf Top Is DialogForm Then Messages.Add(CType(Top, DialogForm).MessageLabel.Text)
-                If Answer Is Nothing OrElse TypeOf Top Is DialogForm OrElse TypeOf Top Is ERRORFORM Then
-                    Top.BeginInvoke(New Action(AddressOf Top.Close))
-                Else
-                    Top.BeginInvoke(Sub() Answer(Top))
-                End If
-            End Sub
-        Watcher.Start()
+    Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
+        Dim Top As Form = Windows.Forms.Application.OpenForms.Cast(Of Form).LastOrDefault(Function(Open) Open.Modal AndAlso Open.Visible)
+        If Top Is Nothing Then Return
+        If TypeOf Top Is DialogForm Then Messages.Add(CType(Top, DialogForm).MessageLabel.Text)
+        Dim Reply As Action(Of Form) = Answer
+        If Reply Is Nothing OrElse Not Answered.Add(Top) OrElse TypeOf Top Is DialogForm OrElse TypeOf Top Is ERRORFORM Then
+            Top.BeginInvoke(New Action(AddressOf Top.Close))
+        Else
+            Top.BeginInvoke(Sub() Reply(Top))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action with Reply answering the modal forms it opens, and returns the message of each
+    ''' dialog met.
+    ''' </summary>
+    Function Answering(ByVal Action As Action, Optional ByVal Reply As Action(Of Form) = Nothing) As List(Of String)
+        Messages = New List(Of String)
+        Answered.Clear()
+        Answer = Reply
         Try
             Action()
         Finally
-            Watcher.Dispose()
+            Answer = Nothing
         End Try
         Return Messages
     End Function
