@@ -13,7 +13,7 @@ Public Class ImportWebsiteForm
             Filter = URLTextBox.Text
             ' Prefix the scheme so the comparison below and the saved path use the full address
             ' form.
-            If Filter.Substring(0, 7).ToLower <> "http://" And Filter.Substring(0, 8).ToLower <> "https://" Then
+            If Not Filter.ToLower.StartsWith("http://") And Not Filter.ToLower.StartsWith("https://") Then
                 Filter = "http://" + Filter
             End If
             For Each ImportProcess In ProcessList
@@ -22,18 +22,17 @@ Public Class ImportWebsiteForm
                     Dim ErrorMessage As New DialogForm("Error: Duplicate URL.  Please enter a non duplicate URL or cancel.", "Folder Organizer - Import UR", DialogForm.DialogType.OkError, False)
                     ErrorMessage.ShowDialog()
                     Exit Sub
-                Else
-                    Try
-                        ' If RestoreProcess does not throw, the deleted entry is back and nothing is
-                        ' added; a failure moves on to the next entry.
-                        Model.RestoreProcess(Filter)
-                        RefreshListView()
-                        Me.Close()
-                        Exit Sub
-                    Catch ex As Exception
-                    End Try
                 End If
             Next
+            Try
+                ' If RestoreProcess does not throw, the deleted entry is back and nothing is
+                ' added; a failure means the address is new.
+                Model.RestoreProcess(Filter)
+                RefreshListView()
+                Me.Close()
+                Exit Sub
+            Catch ex As Exception
+            End Try
 
             ImportProcess = New ProcessClass
             ImportProcess.Path = Filter

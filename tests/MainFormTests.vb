@@ -54,6 +54,13 @@ Public Class MainFormTests
         Drop(Main, New DataObject(DataFormats.StringFormat, "www.localhost/page"))
         Assert.Equal({"www.localhost"}, ListedNames())
         Assert.Equal("http://www.localhost/page", Model.GetProcessAtIndex(0).Path)
+
+        ' Deleted and dropped again, the address comes back once.
+        Main.ProcessListView.Items(0).Selected = True
+        Main.DeleteToolStripMenuItem.PerformClick()
+        Drop(Main, New DataObject(DataFormats.StringFormat, "www.localhost/page"))
+        Assert.Equal({"www.localhost"}, ListedNames())
+        Assert.Empty(Model.DeletedList)
     End Sub
 
     <Fact>

@@ -30,14 +30,31 @@ Public Class ModelTests
         Dim Main As MAINForm = MainWith("/data/a.sh", "http://localhost/site")
         Main.ProcessListView.Items(1).Selected = True
         Main.DeleteToolStripMenuItem.PerformClick()
+        ImportWebsite(Main, "http://localhost/site")
+        Assert.Equal({"a", "site"}, ListedNames())
+        Assert.Empty(Model.DeletedList)
+
+        ' Imported into the list that Delete All emptied, deleted and imported again: one copy.
+        Main.DeleteAllToolStripMenuItem.PerformClick()
+        ImportWebsite(Main, "http://localhost/site")
+        ImportWebsite(Main, "https://localhost/path")
+        Main.ProcessListView.Items(0).Selected = True
+        Main.DeleteToolStripMenuItem.PerformClick()
+        ImportWebsite(Main, "http://localhost/site")
+        Assert.Equal({"localhost", "site"}, ListedNames())
+
+        ' An address shorter than a scheme is imported too.
+        ImportWebsite(Main, "www.ab")
+        Assert.Equal({"localhost", "site", "www.ab"}, ListedNames())
+    End Sub
+
+    Private Sub ImportWebsite(ByVal Main As MAINForm, ByVal Address As String)
         Answering(Sub() Main.WebsiteToolStripMenuItem.PerformClick(),
                   Sub(Dialog)
                       Dim Website As ImportWebsiteForm = CType(Dialog, ImportWebsiteForm)
-                      Website.URLTextBox.Text = "http://localhost/site"
+                      Website.URLTextBox.Text = Address
                       Website.ImportWebsiteButton.PerformClick()
                   End Sub)
-        Assert.Equal({"a", "site"}, ListedNames())
-        Assert.Empty(Model.DeletedList)
     End Sub
 
     <Fact>
