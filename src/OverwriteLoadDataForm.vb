@@ -141,20 +141,18 @@ Public Class OverwriteLoadDataForm
                     For Each pro As ProcessClass In ProcessList
                         If Process.Path = pro.Path Then
                             duplicate = True
-                        Else
-                            'This process has been restored from the data file, but as we cannot add it we will try to restore it.
-                            Try
-                                Model.RestoreProcess(pro.Path)
-                            Catch ex As Exception
-                                'This happens when the restored process has already been added to the list.
-                            End Try
                         End If
                     Next
                     If duplicate Then
                         duplicate = False
                     Else
-                        ' Only processes whose Path matched no existing entry are added.
-                        ModifyProcess(ProcessModification.Add, Process, "", "", 0, -1) '0 is just there so there is something, this variable is not acted on.
+                        'A process from the data file that was deleted before is restored rather than added.
+                        Try
+                            Model.RestoreProcess(Process.Path)
+                        Catch ex As Exception
+                            ' Only processes whose Path matched no existing or deleted entry are added.
+                            ModifyProcess(ProcessModification.Add, Process, "", "", 0, -1) '0 is just there so there is something, this variable is not acted on.
+                        End Try
                     End If
                 Next
 

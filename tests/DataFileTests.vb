@@ -94,7 +94,9 @@ Public Class DataFileTests
     <Fact>
     Sub LoadDataAddsOnlyNewPathsAndRefusesOtherFileNames()
         Reset()
-        Dim Main As MAINForm = MainWith("/data/kept.sh", "/data/second.sh")
+        Dim Main As MAINForm = MainWith("/data/kept.sh")
+        Answering(Sub() WriteAllDataToFile("BackupData.txt"))
+        MainWith("/data/second.sh")
         Answering(Sub() WriteAllDataToFile("DataFile.txt"))
         IO.File.Copy("DataFile.txt", "other.txt")
         Main.ProcessListView.Items(1).Selected = True
@@ -106,6 +108,11 @@ Public Class DataFileTests
 
         Answering(AddressOf LoadData, Sub(Dialog) ChooseFile(Dialog, "DataFile.txt"))
         Assert.Equal("", Settings.ErrorString)
+        Assert.Equal({"kept", "second"}, ListedNames())
+        Assert.Empty(Model.DeletedList)
+
+        ' A file without the restored entry brings no second copy of it.
+        Answering(AddressOf LoadData, Sub(Dialog) ChooseFile(Dialog, "BackupData.txt"))
         Assert.Equal({"kept", "second"}, ListedNames())
     End Sub
 
