@@ -125,8 +125,7 @@ Public Class StartupForm
 
     Private Sub FormLoadComboBox_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles FormLoadComboBox.SelectionChangeCommitted
         Try
-            ' Cases follow the designer item order, and index 0 is the header. Index 12 has no
-            ' case here, so selecting it does nothing.
+            ' Cases follow the designer item order, and index 0 is the header.
             Select Case FormLoadComboBox.SelectedIndex
                 Case 1
                     ExitForm.Show()
@@ -150,6 +149,8 @@ Public Class StartupForm
                     ImportWebsiteForm.Show()
                 Case 11
                     ProgressBarForm.Show()
+                Case 12
+                    FolderOrganizerInternalDataModificationForm.Show()
                 Case 13
                     RenameForm.Show()
                 Case 14
@@ -243,7 +244,7 @@ Public Class StartupForm
         Try
             Select Case ModelActionsComboBox.SelectedIndex
                 Case 1
-                    For i = 0 To Model.NumberOfProcesses - 1
+                    For i = Model.NumberOfProcesses - 1 To 0 Step -1
                         ModifyProcess(ProcessModification.Delete, Model.GetProcessAtIndex(i), "", "", 0, -1)
                     Next
                 Case 2

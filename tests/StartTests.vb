@@ -35,6 +35,20 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub StartFormDeleteAllDeletesEveryEntry()
+        Reset()
+        Model.AddProcess(New ProcessClass With {.Name = "a", .Path = "/data/a.sh"})
+        Model.AddProcess(New ProcessClass With {.Name = "b", .Path = "/data/b.sh"})
+        Dim Startup As StartupForm = MyProject.Forms.StartupForm
+        Startup.Show()
+        Startup.LogInToolStripMenuItem.PerformClick()
+        Startup.ModelActionsComboBox.SelectedIndex = 1
+        Raise(Startup, "ModelActionsComboBox_SelectionChangeCommitted")
+        Assert.Equal(0, Model.NumberOfProcesses)
+        Assert.Equal(2, Model.DeletedList.Count)
+    End Sub
+
+    <Fact>
     Sub ExitFormCancelKeepsMainWindowAndExitSavesAndClosesIt()
         Reset()
         Dim Main As MAINForm = MainWith("/data/kept.sh")
