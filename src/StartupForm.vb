@@ -97,11 +97,12 @@ Public Class StartupForm
     End Sub
 
     ''' <summary>
-    ''' Only an exact match of both buffers opens the maintenance panel. Two empty buffers with no
-    ''' debugger attached offer to close. Any other input just clears.
+    ''' Only an exact match of both buffers with the AdminUsername and AdminPassword settings opens
+    ''' the maintenance panel. Two empty buffers with no debugger attached offer to close. Any other
+    ''' input just clears.
     ''' </summary>
     Private Sub LoginButton_Click(sender As Object, e As EventArgs) Handles LoginButton.Click
-        If Username = "Admin" And Password = "FOAP314" Then
+        If Username = My.Settings.AdminUsername And Password = My.Settings.AdminPassword Then
             FolderOrganizerInternalDataModificationForm.Show()
             Me.Close()
         ElseIf Username = String.Empty And Password = String.Empty Then

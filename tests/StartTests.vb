@@ -49,6 +49,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub LoginWithTheSetAdminCredentialsOpensMaintenanceScreen()
+        Reset()
+        Settings("AdminPassword") = "changed"
+        Dim Startup As StartupForm = MyProject.Forms.StartupForm
+        Startup.Show()
+        Startup.LogInToolStripMenuItem.PerformClick()
+        For Each Password In {"FOAP314", "changed"}
+            For Each Typed In "Admin"
+                Raise(Startup, "UsernameTextBox_KeyPress", New KeyPressEventArgs(Typed))
+            Next
+            For Each Typed In Password
+                Raise(Startup, "PasswordTextBox_KeyPress", New KeyPressEventArgs(Typed))
+            Next
+            Assert.False(Startup.IsDisposed)
+            Startup.LoginButton.PerformClick()
+        Next
+        Assert.True(Startup.IsDisposed)
+        Assert.True(MyProject.Forms.FolderOrganizerInternalDataModificationForm.Visible)
+    End Sub
+
+    <Fact>
     Sub ExitFormCancelKeepsMainWindowAndExitSavesAndClosesIt()
         Reset()
         Dim Main As MAINForm = MainWith("/data/kept.sh")
