@@ -525,7 +525,7 @@ Public Class FolderOrganizerInternalDataModificationForm
             Dim DialogResult As DialogResult = SFD.ShowDialog
             If Not DialogResult = Windows.Forms.DialogResult.Cancel Then
                 'Generate FilePath And FileCreator
-                Dim FilePath As String = IO.Path.GetFileName(SFD.FileName)
+                Dim FilePath As String = SFD.FileName
                 ' Opening a StreamWriter on an existing path overwrites that file.
                 Dim FileCreator As New IO.StreamWriter(FilePath)
                 'Print To File

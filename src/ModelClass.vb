@@ -89,9 +89,8 @@ Public Class ModelClass
     ''' <param name="Process">Process to remove</param>
     Public Sub PermanentlyDeleteprocess(ByVal Process As ProcessClass)
         Try
-            ' Only ProcessList is touched; a copy in DeletedList stays there and is still written
-            ' by SaveAll.
             ProcessList.Remove(Process) 'This removes the process from anything so therefore it will not be added to the save procceslist and will not ever be added again
+            DeletedList.Remove(Process)
         Catch ex As Exception
 
         End Try

@@ -12,7 +12,11 @@ Public Class ModelTests
         Dim Saved As New ModelClass
         Saved.AddProcess(New ProcessClass With {.Name = "a", .Path = "/data/a.sh"})
         Saved.AddProcess(New ProcessClass With {.Name = "b", .Path = "/data/b.sh"})
+        Saved.AddProcess(New ProcessClass With {.Name = "c", .Path = "/data/c.sh"})
+        Saved.DeleteProcess(Saved.GetProcessAtIndex(2))
         Saved.DeleteProcess(Saved.GetProcessAtIndex(1))
+        ' A deleted entry deleted for good is neither saved nor loaded again.
+        Saved.PermanentlyDeleteprocess(Saved.DeletedList(0))
         Saved.SaveAll()
         Saved.SaveAll()
         Assert.Equal(1, Saved.NumberOfProcesses)
@@ -109,7 +113,7 @@ Public Class ModelTests
     End Sub
 
     <Fact>
-    Sub MaintenanceScreenLoadsDataFile()
+    Sub MaintenanceScreenLoadsDataFileAndSavesItWhereChosen()
         Reset()
         Settings.Comments = "in file"
         MainWith("/data/a.sh")
@@ -119,6 +123,10 @@ Public Class ModelTests
         Maintenance.LoadDataFromFileButton.PerformClick()
         Assert.Equal("/data/a.sh", Maintenance.ProcessListView.Items(0).SubItems(2).Text)
         Assert.Equal("in file", Maintenance.CommentsTextBox.Text)
+
+        IO.Directory.CreateDirectory(IO.Path.Combine(WorkFolder, "saved"))
+        Answering(Sub() Maintenance.SaveToDataFileButton.PerformClick(), Sub(Dialog) ChooseFile(Dialog, "saved/Copy.txt"))
+        Assert.Contains("/data/a.sh", IO.File.ReadAllText(IO.Path.Combine(WorkFolder, "saved", "Copy.txt")))
     End Sub
 
     ''' <summary>
