@@ -12,7 +12,7 @@ Public Class ImportForm
     ''' Starts True while the hidden checkbox starts unchecked, so cascading is on by default.
     ''' </summary>
     Private CheckSubFolders As Boolean = True
-    Private Time As Integer
+    Private Time As Long
 
     ''' <summary>
     ''' Lists All the Files and folders recurively into a list. 
@@ -24,9 +24,9 @@ Public Class ImportForm
     ''' <param name="DeepSearchRoot">If deep searching, set to the folder that is being found.</param>
     ''' <param name="SearchString">Set to "" by default.</param>
     Private Sub FindAllFiles(ByVal FilesFound As System.Collections.Generic.List(Of String), ByVal startFilePath As String, ByVal baseNode As Integer, Optional ByVal DeepSearch As Boolean = False, Optional ByVal DeepSearchRoot As String = "", Optional ByVal SearchString As String = "")
-        ' Seconds into the current hour, 0 to 3599. Example: 10:05:30 gives 5 * 60 + 30 = 330. It
-        ' is compared with Time, which the caller sets the same way.
-        Dim LoopStartTime As Integer = (System.DateTime.Now.Minute * 60) + System.DateTime.Now.Second
+        ' Whole seconds of the clock, which run on across hours and days. It is compared with
+        ' Time, which the caller sets the same way.
+        Dim LoopStartTime As Long = System.DateTime.Now.Ticks \ TimeSpan.TicksPerSecond
 
         ' Once Abort is set, every later call exits here at once. The caller resets it and shows
         ' the timeout dialog.
@@ -120,10 +120,10 @@ Public Class ImportForm
             If Path.GetFileName(File) = "desktop.ini" Then
             Else
                 If DeepSearchRoot = "" Then
-                    ImportTreeView.Nodes.Item(Node).Nodes.Add(Path.GetFileName(File))
+                    ImportTreeView.Nodes.Item(Node).Nodes.Add(File, Path.GetFileName(File))
                 Else
                     Dim TreNode As TreeNode() = ImportTreeView.Nodes.Find(DeepSearchRoot, True)
-                    TreNode(0).Nodes.Add(StartFilePath, Path.GetFileName(File))
+                    TreNode(0).Nodes.Add(File, Path.GetFileName(File))
                 End If
             End If
         Next
@@ -154,7 +154,7 @@ Public Class ImportForm
 
             ' One baseline covers all six scans, so the 60-second budget is shared, not per
             ' folder.
-            Time = (System.DateTime.Now.Minute * 60) + System.DateTime.Now.Second
+            Time = System.DateTime.Now.Ticks \ TimeSpan.TicksPerSecond
 
             If SpecialDirectory = True Then
                 FindAllFiles(NodeList, Folder, 0, True)
@@ -226,25 +226,26 @@ Public Class ImportForm
     Private Sub ImportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton.Click
         Try
             Me.Cursor = Cursors.WaitCursor
+            ' Both lists start empty on every click, so a click after a failed import takes only
+            ' what is checked now.
+            CheckList.Clear()
+            ImportList.Clear()
             For Each node As TreeNode In GetCheck(ImportTreeView.Nodes)
-                ' FullPath joins the display texts, not disk paths. Only its last part is used, to
-                ' match files in TotalList by name.
-                CheckList.Add(node.FullPath)
+                ' A file node's key is the file's full path, which matches its entry in TotalList.
+                CheckList.Add(node.Name)
             Next
 
-            ' CheckList and ImportList are fields and are never cleared here. A click after a
-            ' failed import starts from the earlier entries.
             For Each File As String In CheckList
-                ' The test lets ImportList reach 102 entries. Each checked name adds at most one
-                ' file, because of the name check below.
-                If ImportList.Count - 1 > 100 Then
+                ' ImportList stops at 100 entries. Each checked file adds at most one entry,
+                ' because of the path check below.
+                If ImportList.Count >= 100 Then
                     Exit For
                 End If
 
-                Dim FileName As String = Path.GetFileName(File)
+                Dim FileName As String = File
 
                 For Each FileToCheck As String In TotalList
-                    Dim TotalListFileName As String = Path.GetFileName(FileToCheck)
+                    Dim TotalListFileName As String = FileToCheck
 
                     If TotalListFileName = FileName Then
                         ' This is a case-sensitive substring test on the whole path, unlike the
@@ -253,10 +254,9 @@ Public Class ImportForm
                             Dim AlreadyAdded As Boolean = False
 
                             For Each imp As String In ImportList
-                                ' Duplicates are judged by file name alone, so only the first file
-                                ' with a given name is imported. This also absorbs the repeated
+                                ' Duplicates are judged by full path, which also absorbs the repeated
                                 ' entries a rescan adds to TotalList.
-                                If Path.GetFileName(imp) = Path.GetFileName(FileToCheck) Then
+                                If imp = FileToCheck Then
                                     AlreadyAdded = True
                                 End If
                             Next
@@ -273,9 +273,9 @@ Public Class ImportForm
 
             Dim Files As Integer = ImportList.Count - 1
 
-            ' With the 102-entry ceiling, Files is at most 101 and this cap never applies, so up
-            ' to 102 files are imported. Example: Count 102 gives Files 101; 101 - 1 = 100 is not
-            ' > 100. If nothing matched, Files is -1 and the loop below does not run.
+            ' With the 100-entry ceiling, Files is at most 99 and this cap never applies, so up to
+            ' 100 files are imported. If nothing matched, Files is -1 and the loop below does not
+            ' run.
             If Files - 1 > 100 Then
                 Files = 100
             End If
@@ -320,7 +320,7 @@ Public Class ImportForm
             ' gains a second copy of each file.
             ImportTreeView.Nodes.Clear()
 
-            Time = (System.DateTime.Now.Minute * 60) + System.DateTime.Now.Second
+            Time = System.DateTime.Now.Ticks \ TimeSpan.TicksPerSecond
 
             If SpecialDirectory = True Then
                 FindAllFiles(NodeList, Folder, 0, True)

@@ -121,12 +121,30 @@ Public Class MainFormTests
         MyProject.Forms.ImportForm.Close()
         Assert.True(Main.FilesToolStripMenuItem.Enabled And Main.FolderToolStripMenuItem.Enabled)
 
-        Main.ImportFolderBrowserDialog.SelectedPath = WorkFolder
+        ' ImportForm lists the chosen folder joined with "\"; here that names a folder of its own,
+        ' which holds "one" and "two", read in turn as "one\" and "two\", each with a same.sh.
+        Dim Chosen As String = IO.Path.Combine(WorkFolder, "import")
+        IO.Directory.CreateDirectory(Chosen)
+        For Each Name In {"one", "two"}
+            IO.Directory.CreateDirectory(IO.Path.Combine(Chosen & "\", Name))
+            IO.Directory.CreateDirectory(IO.Path.Combine(Chosen & "\", Name & "\"))
+            IO.File.WriteAllText(IO.Path.Combine(Chosen & "\", Name & "\", "same.sh"), "")
+        Next
+        Main.ImportFolderBrowserDialog.SelectedPath = Chosen
         Answering(Sub() Main.FolderToolStripMenuItem.PerformClick(), Sub(Dialog) CType(Dialog.AcceptButton, Button).PerformClick())
-        Assert.Equal(WorkFolder, Folder)
+        Assert.Equal(Chosen, Folder)
         Assert.True(SpecialDirectory)
-        Assert.True(MyProject.Forms.ImportForm.Visible)
+        Dim Import As ImportForm = MyProject.Forms.ImportForm
+        Assert.True(Import.Visible)
         Assert.False(Main.FilesToolStripMenuItem.Enabled Or Main.FolderToolStripMenuItem.Enabled)
+
+        ' Both checked files of the same name are imported, each from its own folder.
+        For Each Node In Import.ImportTreeView.Nodes.Find(Chosen, False)(0).Nodes.Cast(Of TreeNode).SelectMany(Function(Child) Child.Nodes.Cast(Of TreeNode))
+            Node.Checked = True
+        Next
+        Import.ImportButton.PerformClick()
+        Assert.Equal({"same", "same"}, ListedNames())
+        Assert.Equal({Chosen & "\/one\/same.sh", Chosen & "\/two\/same.sh"}, Enumerable.Range(0, 2).Select(Function(Index) Model.GetProcessAtIndex(Index).Path).OrderBy(Function(Found) Found))
     End Sub
 
     <Fact>
