@@ -80,6 +80,8 @@ Module FolderOrganizerModule
                 fileIcon = SystemIcons.Error
             End Try
             ImageList.Images.Add(fileIcon)
+            ' The image list keeps its own copy, so the shell's icon handle is destroyed here.
+            If myFileInfo.hIcon <> IntPtr.Zero Then DestroyIcon(myFileInfo.hIcon)
             nIndex += 1
         Catch ex As Exception
             DisplayError(InternalError.GetIconFromFile)
@@ -101,9 +103,11 @@ Module FolderOrganizerModule
                 Dim req As WebRequest = WebRequest.Create(value)
                 ' This is a blocking request on the calling thread. RefreshListView makes one per
                 ' URL row, so a refresh waits on every site.
-                Dim response As HttpWebResponse = CType(req.GetResponse, HttpWebResponse)
-                Dim stream As Stream = response.GetResponseStream
-                ImageList.Images.Add(System.Drawing.Image.FromStream(stream))
+                ' The response, and with it its stream and connection, is closed once the icon is read.
+                Using response As HttpWebResponse = CType(req.GetResponse, HttpWebResponse)
+                    Dim stream As Stream = response.GetResponseStream
+                    ImageList.Images.Add(System.Drawing.Image.FromStream(stream))
+                End Using
             Else
                 ImageList.Images.Add(MAINForm.DefaultImageList.Images(1))
             End If
@@ -203,7 +207,7 @@ Module FolderOrganizerModule
     ''' <returns>Boolean</returns>
     ''' <remarks></remarks>
     Function isURL(ByVal URL As String) As Boolean
-        Return Regex.IsMatch(URL, "((https?:\/\/|www\.|na\.|us\.|eu\.)([-\w\.]+)+(:\d+)?(\/([\w\/_\.]*(\?\S+)?)?)?)")
+        Return Regex.IsMatch(URL, "^((https?:\/\/|www\.|na\.|us\.|eu\.)([-\w\.]+)+(:\d+)?(\/([\w\/_\.]*(\?\S+)?)?)?)")
     End Function
 
     ''' <summary>
@@ -595,6 +599,8 @@ Module FolderOrganizerModule
     ByVal cbFileInfo As Integer, _
     ByVal uFlags As Integer) _
     As IntPtr
+
+    Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 
     '
     ' Constant

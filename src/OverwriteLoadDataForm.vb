@@ -100,6 +100,8 @@ Public Class OverwriteLoadDataForm
                     'Add the temp letter string to the temp letters list
                     TempLettersList.Add(CurrentLetterscharSting)
                 Loop
+                'Close the file so it can be seen as an independent file.
+                tempCurrentFileStream.Close()
 
                 'Read in the file by process.
                 'process property locations:
@@ -155,9 +157,6 @@ Public Class OverwriteLoadDataForm
                         End Try
                     End If
                 Next
-
-                'Close the file so it can be seen as an independent file.
-                tempCurrentFileStream.Close()
 
             Else
                 Dim ErrorForm As New DialogForm("Invalid Data File.  Please choose a valid Data File.", "Folder Organizer - Load Data", DialogForm.DialogType.OkError, False)

@@ -63,6 +63,40 @@ Public Class MainFormTests
         Assert.Empty(Model.DeletedList)
     End Sub
 
+    ''' <summary>
+    ''' The website's icon is asked of a proxy of the test's own on this machine, which answers with
+    ''' a red icon.
+    ''' </summary>
+    <Fact>
+    Sub WebsiteRowShowsTheSiteIcon()
+        Reset()
+        Dim Icon As New IO.MemoryStream
+        Using Red As New Bitmap(16, 16)
+            Graphics.FromImage(Red).Clear(Color.Red)
+            Red.Save(Icon, Imaging.ImageFormat.Png)
+        End Using
+        Dim Proxy As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Proxy.Start()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(Proxy.LocalEndpoint, Net.IPEndPoint).Port)
+        Dim Serving As New Threading.Thread(
+            Sub()
+                Try
+                    Using Client As Net.Sockets.TcpClient = Proxy.AcceptTcpClient()
+                        Dim Reader As New IO.StreamReader(Client.GetStream())
+                        Do Until Reader.ReadLine() = ""
+                        Loop
+                        Dim Answer As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Length: " & Icon.Length & vbCrLf & vbCrLf).Concat(Icon.ToArray()).ToArray()
+                        Client.GetStream().Write(Answer, 0, Answer.Length)
+                    End Using
+                Catch ex As Exception
+                End Try
+            End Sub) With {.IsBackground = True}
+        Serving.Start()
+        Dim Main As MAINForm = MainWith("http://www.one.test/page")
+        Proxy.Stop()
+        Assert.Equal(Color.Red.ToArgb(), CType(Main.ProcessImageList.Images(0), Bitmap).GetPixel(8, 8).ToArgb())
+    End Sub
+
     <Fact>
     Sub DraggedItemMovesOntoTargetAndListKeepsCustomOrder()
         Reset()
