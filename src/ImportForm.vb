@@ -242,12 +242,8 @@ Public Class ImportForm
                     Exit For
                 End If
 
-                Dim FileName As String = File
-
                 For Each FileToCheck As String In TotalList
-                    Dim TotalListFileName As String = FileToCheck
-
-                    If TotalListFileName = FileName Then
+                    If FileToCheck = File Then
                         ' This is a case-sensitive substring test on the whole path, unlike the
                         ' exact-name test in AddToNode.
                         If FileToCheck.Contains("Desktop.ini") = False Then
