@@ -16,13 +16,13 @@ Public Class OverwriteLoadDataForm
             'Create a new list of process that will contain all of the data from the file that will give all of the information to construct the list of processes.
             Dim tempNewProcessList As New List(Of ProcessClass)
             'These hold all of the general data that is read in from the file.
-            Dim tempModeString As String = "", tempLastUsedPathString As String = "", tempLastStartDirectoryString As String = "", tempSortByString As String = "", tempCommentsString As String = ""
+            Dim tempErrorCodeString As String = "", tempAdditionalInformationString As String = "", tempDescriptionString As String = "", tempErrorString As String = "", tempCommentsString As String = ""
             Dim tempMainFormRunCounterInteger As Integer = 0, tempCustomOrderInteger As Integer = 0, tempRunCounterDouble As Decimal = 0, tempIDInteger As Integer = 0
-            Dim tempMainFormSize As Size, tempMainFormLocation As Point, tempMainFormControlSize As Size
-            Dim temppixelsFromBottomString As String = "", temppixelsFromLeftString As String = ""
+            Dim tempMainFormSize As Size, tempMainFormLocation As Point, tempResolution As Size
+            Dim tempViewString As String = "", tempVersionString As String = ""
 
             'This will read-in the data fromt the file.
-            ReadInDataFile(DataFileString, FileLoadFailer, tempNewProcessList, tempModeString, tempLastUsedPathString, tempLastStartDirectoryString, tempSortByString, tempCommentsString, tempMainFormRunCounterInteger, tempRunCounterDouble, tempCustomOrderInteger, tempIDInteger, tempMainFormSize, tempMainFormLocation, tempMainFormControlSize, temppixelsFromBottomString, temppixelsFromLeftString)
+            ReadInDataFile(DataFileString, FileLoadFailer, tempNewProcessList, tempErrorCodeString, tempAdditionalInformationString, tempDescriptionString, tempErrorString, tempCommentsString, tempMainFormRunCounterInteger, tempRunCounterDouble, tempCustomOrderInteger, tempIDInteger, tempMainFormSize, tempMainFormLocation, tempResolution, tempViewString, tempVersionString)
 
             'Throw and exemption if the file failes to open.
             If FileLoadFailer Then
