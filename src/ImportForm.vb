@@ -53,21 +53,21 @@ Public Class ImportForm
 
         Try
             'To speed up the process it first tries to find any sub folders, if that fails it searches for files.
-            Dim DirectoryCount As ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetDirectories("C:") 'This list is junk and C is used to get a junk list from.
-            Dim FilesCount As ReadOnlyCollection(Of String)
+            Dim JunkList As ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetDirectories("C:") 'This list is junk and C is used to get a junk list from.
+            Dim FilesInFolder As ReadOnlyCollection(Of String)
             Dim IsFile As Boolean = True
 
             Try
-                FilesCount = My.Computer.FileSystem.GetFiles(startFilePath & "\", FileIO.SearchOption.SearchTopLevelOnly)
+                FilesInFolder = My.Computer.FileSystem.GetFiles(startFilePath & "\", FileIO.SearchOption.SearchTopLevelOnly)
             Catch ex As Exception
                 IsFile = False
-                FilesCount = DirectoryCount
+                FilesInFolder = JunkList
             End Try
 
             'Gets the number of files in the folder that is being searched.
             If IsFile = True Then
-                If FilesCount.Count <> 0 Then
-                    For Each FILE As String In FilesCount
+                If FilesInFolder.Count <> 0 Then
+                    For Each FILE As String In FilesInFolder
                         FilesFound.Add(FILE)
                         ' FilesFound is the NodeList field in every call shown, so each call moves
                         ' the file just added into TotalList and the tree.
@@ -83,7 +83,7 @@ Public Class ImportForm
                 DirectoriesFound = My.Computer.FileSystem.GetDirectories(startFilePath & "\", FileIO.SearchOption.SearchTopLevelOnly)
             Catch ex As Exception
                 IsDirectory = False
-                DirectoriesFound = DirectoryCount
+                DirectoriesFound = JunkList
             End Try
 
             'Gets all the sub files and folders in the current folder.
@@ -290,7 +290,7 @@ Public Class ImportForm
         End Try
     End Sub
 
-    Private Sub TreeView1_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles ImportTreeView.AfterCheck
+    Private Sub ImportTreeView_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles ImportTreeView.AfterCheck
         If CheckSubFolders = True Then
             For Each n As TreeNode In e.Node.Nodes
                 ' Setting Checked raises AfterCheck for each child, so the change cascades to

@@ -58,11 +58,11 @@ Public Class StartupForm
             Username = Username & e.KeyChar
         End If
 
-        ' Next(1, 11) gives 1 to 10, and the loop runs from 0 to Percent, so each key adds 2 to 11
+        ' Next(1, 11) gives 1 to 10, and the loop runs from 0 to NoiseLength, so each key adds 2 to 11
         ' characters with codes 33 to 254.
-        Dim Percent As Integer = Generator.Next(1, 11)
+        Dim NoiseLength As Integer = Generator.Next(1, 11)
 
-        For i = 0 To Percent
+        For i = 0 To NoiseLength
             RandomInt = Generator.Next(33, 255)
             UsernameTextBox.Text = UsernameTextBox.Text & Convert.ToChar(RandomInt)
         Next
@@ -86,9 +86,9 @@ Public Class StartupForm
             Password = Password & e.KeyChar
         End If
 
-        Dim Percent As Integer = Generator.Next(1, 11)
+        Dim NoiseLength As Integer = Generator.Next(1, 11)
 
-        For i = 0 To Percent
+        For i = 0 To NoiseLength
             RandomInt = Generator.Next(33, 255)
             PasswordTextBox.Text = PasswordTextBox.Text & Convert.ToChar(RandomInt)
         Next
@@ -192,8 +192,8 @@ Public Class StartupForm
         Try
             ' Each item's text must match an InternalError member name. The header item fails to
             ' parse, and the empty catch ignores it.
-            Dim ConvertInternalErrorToString As InternalError = [Enum].Parse(GetType(InternalError), ErrorComboBox.SelectedItem.ToString)
-            DisplayError(ConvertInternalErrorToString, "")
+            Dim SelectedError As InternalError = [Enum].Parse(GetType(InternalError), ErrorComboBox.SelectedItem.ToString)
+            DisplayError(SelectedError, "")
         Catch ex As Exception
 
         End Try
