@@ -46,7 +46,7 @@ Module FolderOrganizerModule
         ERRORFORM.ShowDialog()
     End Sub
 
-    Public nIndex As Integer = 0
+    Public FileIconCount As Integer = 0
 
     ''' <summary>
     ''' Gets the icon of an item and adds it to the list of icons
@@ -56,12 +56,8 @@ Module FolderOrganizerModule
     ''' <remarks></remarks>
     Public Sub GetFileIcon(ByVal FilePath As String, ByVal ImageList As ImageList)
         Try
-            Dim tempPath As String = FilePath
-
-            Dim SHFileInfoReturn As IntPtr
             Dim fileIcon As Icon
             Dim myFileInfo As New SHFILEINFO
-            Dim MyFileDialog As New OpenFileDialog
 
             'Just sets up this String is "\0\0........" (259 times in this case, more are thrown for the unicode possibility when adding a string longer than 259 characters, won't happen in this case though.
             myFileInfo.szDisplayName = New String(Chr(0), 260)
@@ -69,7 +65,7 @@ Module FolderOrganizerModule
 
             ' The flags 256 Or 1 = 257 ask for a small icon handle in hIcon. The return value is
             ' not used.
-            SHFileInfoReturn = SHGetFileInfo(tempPath, _
+            SHGetFileInfo(FilePath, _
             0, myFileInfo, Marshal.SizeOf(myFileInfo), _
             SHGFI_ICON Or SHGFI_SMALLICON)
             Try
@@ -82,7 +78,7 @@ Module FolderOrganizerModule
             ImageList.Images.Add(fileIcon)
             ' The image list keeps its own copy, so the shell's icon handle is destroyed here.
             If myFileInfo.hIcon <> IntPtr.Zero Then DestroyIcon(myFileInfo.hIcon)
-            nIndex += 1
+            FileIconCount += 1
         Catch ex As Exception
             DisplayError(InternalError.GetIconFromFile)
         End Try

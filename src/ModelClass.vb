@@ -48,10 +48,9 @@ Public Class ModelClass
     ''' <param name="CustomOrder">Set the custom order to this variable if it is not -1</param>
     ''' <param name="SetDeleted">Set the process to be deleted</param>
     Public Sub ModifyProcess(ByVal ProcessName As String, ByVal ProcessPath As String, Optional ByVal RunCounterIncrease As Double = 0, Optional ByVal CustomOrder As Integer = -1, Optional ByVal SetDeleted As Boolean = False)
-        Dim TempProcess As New ProcessClass 'Creates new temporary process
         ' The process is found by its path, so ProcessPath must already belong to an item in
         ' ProcessList; the path itself cannot be changed through this sub.
-        TempProcess = GetProcessAtIndex(GetProcessIndex(ProcessPath)) 'Assigns temp process to process found in the appropriate index
+        Dim TempProcess As ProcessClass = GetProcessAtIndex(GetProcessIndex(ProcessPath)) 'Assigns temp process to process found in the appropriate index
 
         If ProcessName <> String.Empty Then 'If process name is not empty
             TempProcess.Name = ProcessName 'Change it to the new one
@@ -174,8 +173,6 @@ Public Class ModelClass
     ''' </summary>
     Public Sub SaveAll()
         Try
-            Dim ListCount As Integer = 0
-
             My.Settings.ProcessString = String.Empty 'Empty the previously save string so there is no crossover of data
 
             ' The deleted entries are saved too, with Deleted set to True, from a copy so that
