@@ -58,8 +58,8 @@ Public Class StartupForm
             Username = Username & e.KeyChar
         End If
 
-        ' Next(1, 11) gives 1 to 10, and the loop runs from 0 to NoiseLength, so each key adds 2 to 11
-        ' characters with codes 33 to 254.
+        ' Next(1, 11) gives 1 to 10, and the loop runs from 0 to NoiseLength, so each key adds 2 to
+        ' 11 characters with codes 33 to 254.
         Dim NoiseLength As Integer = Generator.Next(1, 11)
 
         For i = 0 To NoiseLength
